@@ -1,0 +1,27 @@
+Public Class C_Trace
+
+    Public Shared Sub LogOut(ByVal Category As String, ByVal logStr As String, ByVal msgBoxFL As Boolean)
+
+        'デフォルトのトレースリスナーを得る
+        Dim objDefaultTrace As System.Diagnostics.DefaultTraceListener
+        ' A "Default" listener must be registered, or setting its file name throws.
+        objDefaultTrace = Trace.Listeners("Default")
+        '出力するログファイル名を設定
+        objDefaultTrace.LogFileName = TraceLogPath
+
+        If msgBoxFL = True Then
+            Dim pattern As Integer
+            ' "ER" gets a fixed caption and critical icon; other categories become the caption
+            ' with an information icon.
+            If Category = "ER" Then
+                pattern = MsgBoxStyle.Critical
+                MessageBox.Show(logStr, "エラー発生", MessageBoxButtons.OK, pattern)
+            Else
+                pattern = MsgBoxStyle.Information
+                MessageBox.Show(logStr, Category, MessageBoxButtons.OK, pattern)
+            End If
+        End If
+
+    End Sub
+
+End Class

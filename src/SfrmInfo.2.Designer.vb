@@ -1,0 +1,4 @@
+Partial Class SfrmInfo
+    Inherits System.Windows.Forms.Form
+
+End Class

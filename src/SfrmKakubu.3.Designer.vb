@@ -1,0 +1,4 @@
+Partial Class SfrmKakubu
+    Inherits System.Windows.Forms.Form
+
+End Class

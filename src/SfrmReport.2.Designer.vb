@@ -1,0 +1,61 @@
+Partial Class SfrmReport
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents lblFepX2 As System.Windows.Forms.Label
+    Friend WithEvents lblFepY2 As System.Windows.Forms.Label
+    Friend WithEvents lblFepX1 As System.Windows.Forms.Label
+    Friend WithEvents lblFepY1 As System.Windows.Forms.Label
+    Friend WithEvents lblFefX2 As System.Windows.Forms.Label
+    Friend WithEvents lblFefY2 As System.Windows.Forms.Label
+    Friend WithEvents lblFefX1 As System.Windows.Forms.Label
+    Friend WithEvents lblFefY1 As System.Windows.Forms.Label
+    Friend WithEvents lblFeY1 As System.Windows.Forms.Label
+    Friend WithEvents lblFeX1 As System.Windows.Forms.Label
+    Friend WithEvents lblFeY2 As System.Windows.Forms.Label
+    Friend WithEvents lblFeX2 As System.Windows.Forms.Label
+    Friend WithEvents lblJFy2 As System.Windows.Forms.Label
+    Friend WithEvents lblJFx1 As System.Windows.Forms.Label
+    Friend WithEvents lblJFy1 As System.Windows.Forms.Label
+    Friend WithEvents lblJFx2 As System.Windows.Forms.Label
+    Friend WithEvents lblJEx2 As System.Windows.Forms.Label
+    Friend WithEvents lblJEy1 As System.Windows.Forms.Label
+    Friend WithEvents lblJEx1 As System.Windows.Forms.Label
+    Friend WithEvents lblJEy2 As System.Windows.Forms.Label
+    Friend WithEvents lblT As System.Windows.Forms.Label
+    Friend WithEvents lblh As System.Windows.Forms.Label
+    Friend WithEvents lblAlfa As System.Windows.Forms.Label
+    Friend WithEvents lblteisuu1 As System.Windows.Forms.Label
+    Friend WithEvents lblteisuu2 As System.Windows.Forms.Label
+    Friend WithEvents lblK1 As System.Windows.Forms.Label
+    Friend WithEvents lblK2 As System.Windows.Forms.Label
+    Friend WithEvents lblRf1 As System.Windows.Forms.Label
+    Friend WithEvents lblneedT As System.Windows.Forms.Label
+    Friend WithEvents lblXave As System.Windows.Forms.Label
+    Friend WithEvents lblYave As System.Windows.Forms.Label
+    Friend WithEvents lblKijun As System.Windows.Forms.Label
+    Friend WithEvents lblRyaku As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtBairitu As System.Windows.Forms.TextBox
+    Friend WithEvents linkDraw As System.Windows.Forms.LinkLabel
+    Friend WithEvents linkShoken As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents txtChouName As System.Windows.Forms.TextBox
+    Friend WithEvents txtSoudanNo1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSoudanNo2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtNyuName As System.Windows.Forms.TextBox
+    Friend WithEvents txtSindanNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents txtGenChouName As System.Windows.Forms.TextBox
+    Friend WithEvents txtGenchouNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+
+End Class

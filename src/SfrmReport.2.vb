@@ -1,0 +1,4 @@
+Partial Public Class SfrmReport
+    Inherits System.Windows.Forms.Form
+
+End Class
