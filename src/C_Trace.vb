@@ -1,6 +1,6 @@
 Public Class C_Trace
 
-    Public Shared Sub LogOut(ByVal Category As String, ByVal logStr As String, ByVal msgBoxFL As Boolean)
+    Public Shared Sub LogOut(ByVal Category As String, ByVal logStr As String, Optional ByVal msgBoxFL As Boolean = False)
 
         'デフォルトのトレースリスナーを得る
         Dim objDefaultTrace As System.Diagnostics.DefaultTraceListener
@@ -8,6 +8,7 @@ Public Class C_Trace
         objDefaultTrace = Trace.Listeners("Default")
         '出力するログファイル名を設定
         objDefaultTrace.LogFileName = TraceLogPath
+        objDefaultTrace.WriteLine(logStr, Category)
 
         If msgBoxFL = True Then
             Dim pattern As Integer
@@ -15,10 +16,10 @@ Public Class C_Trace
             ' with an information icon.
             If Category = "ER" Then
                 pattern = MsgBoxStyle.Critical
-                MessageBox.Show(logStr, "エラー発生", MessageBoxButtons.OK, pattern)
+                MessageBox.Show(logStr, "エラー発生", MessageBoxButtons.OK, CType(pattern, MessageBoxIcon))
             Else
                 pattern = MsgBoxStyle.Information
-                MessageBox.Show(logStr, Category, MessageBoxButtons.OK, pattern)
+                MessageBox.Show(logStr, Category, MessageBoxButtons.OK, CType(pattern, MessageBoxIcon))
             End If
         End If
 

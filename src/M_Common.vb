@@ -133,7 +133,7 @@ Module M_Common
     '                       タスクマネージャで残り続けるタスクを削除する
     '　備考：
     '-------------------------------------------------------------------------------
-    Public Function FinishProcesses(ByVal xlapp As Excel.Application, ByVal xlBooks, ByVal xlBook, ByVal xlSheets) As Boolean
+    Public Function FinishProcesses(ByVal xlapp As Excel.Application, ByVal xlBooks As Object, ByVal xlBook As Object, ByVal xlSheets As Object) As Boolean
 
         ' Closes the workbook without saving, quits Excel, and releases the COM references from
         ' child to parent: sheets, book, books, then the application. It then kills leftover Excel
