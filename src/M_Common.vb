@@ -1334,6 +1334,7 @@ Module M_Common
         ' written here. Returns False on cancel, when overwrite is declined, or on a logged error.
         Dim DFileInfo As System.IO.FileInfo
         Dim TFileInfo As System.IO.FileInfo
+        Dim oldFileName As String = targetFileName
 
         Try
             With tmpDialog
@@ -1367,6 +1368,7 @@ Module M_Common
                 'ファイルの存在確認
                 If System.IO.File.Exists(targetFileName) Then
                     If MsgBoxYN("指定されたファイルは既に存在しています上書きしてよろしいですか？") = DialogResult.No Then
+                        targetFileName = oldFileName
                         Exit Function
                     End If
                 End If

@@ -27,7 +27,7 @@ Partial Module M_Seimitsu
         Books = exApp.Workbooks
         pageNo = 1
         'ヘッダー&フッター
-        Header = "&9" + tINFO.Name + vbLf + Format(Date.Now, "yyyy/MM/dd HH") + " Page-"
+        Header = "&9" + tINFOS.Name + vbLf + Format(Date.Now, "yyyy/MM/dd HH") + " Page-"
         wkstr = "&9" + sindanINFO.sindanName & " シリアルNo." & sindanINFO.sindanNo & " ＜" & tINFOS.Joutai & "＞"
         Try
             'テンプレートファイルを開く
