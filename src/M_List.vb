@@ -141,11 +141,8 @@ Module M_List
             w.kijunT = dat(i, 3) : w.gousei = dat(i, 3) * 120
             wallListP.Add(w)
         Next
-        '利用者の壁仕様（部材設定）は20件の枠を常に持つ
-        wallListOrg.Clear()
-        For i As Integer = 0 To 19
-            wallListOrg.Add(New WALL_LIST With {.code = "", .name = ""})
-        Next
+        '利用者の壁仕様（部材設定、BUZAI.ini）
+        Call New SfrmOrgWallSet().getBuzaiDat()
     End Sub
 
     '-------------------------------------------------------------------------------

@@ -1,8 +1,4 @@
 Public Class OrgWallTests
-    Private Shared Function M(ByVal name As String) As Type
-        Return GetType(SfrmOrgWallSet).Assembly.GetType("EPDWAP." & name)
-    End Function
-
     ' 部材設定: an entry added in the dialog is written to BUZAI.ini, read back into wallListOrg and
     ' printed on the sheet Wall4; an entry without a name is refused.
     <Fact>
@@ -23,19 +19,16 @@ Public Class OrgWallTests
                        CType(c("btnSave"), Button).PerformClick()
                        f.Close()
                        Assert.Equal("X901,2,2.5,300,構造用合板 厚9mm", File.ReadAllText(ini, System.Text.Encoding.Default).Trim())
-                       M("M_List").GetField("wallListOrg").GetValue(Nothing).Clear()
+                       wallListOrg.Clear()
                        Call New SfrmOrgWallSet().getBuzaiDat()
-                       Dim w = M("M_List").GetField("wallListOrg").GetValue(Nothing)(0)
+                       Dim w = wallListOrg(0)
                        Assert.Equal({"X901", 2, "構造用合板 厚9mm", 2.5D, 300D}, {w.code, w.category, w.name, w.kijunT, w.gousei})
-                       For Each t In {"SWdt_X1", "SWdt_Y1"}
-                           Dim dt As New DataTable
-                           M("M_Seimitsu").GetMethod("setWallSeiDt").Invoke(Nothing, {dt})
-                           M("M_Common").GetField(t).SetValue(Nothing, dt)
-                       Next
-                       Assert.True(M("M_Seimitsu").GetMethod("printSeiExcelFile").Invoke(Nothing, {New SfrmReport, True}))
+                       SWdt_X1 = New DataTable : setWallSeiDt(SWdt_X1)
+                       SWdt_Y1 = New DataTable : setWallSeiDt(SWdt_Y1)
+                       Assert.True(printSeiExcelFile(New SfrmReport, True))
                    Finally
                        File.Delete(ini)
-                       M("M_Common").GetMethod("releaseGlobals").Invoke(Nothing, Nothing)
+                       releaseGlobals()
                        Call New SfrmOrgWallSet().getBuzaiDat()
                    End Try
                End Sub)

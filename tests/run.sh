@@ -7,5 +7,7 @@ out=bin/Debug/net48
 export LANG=ja_JP.SJIS MONO_IOMAP=all
 xvfb-run -a mono "$out/xunit.console.exe" "$out/EPDWAP.Tests.dll" -noappdomain -parallel none "$@" | tee "$out/xunit.log"
 rc=$?
-awk -F'[:,] *' '/Total:/ {for (i=1;i<NF;i++) v[$i]=$(i+1); printf "%d passed, %d failed\n", v["Total"]-v["Failed"]-v["Errors"]-v["Skipped"], v["Failed"]+v["Errors"]}' "$out/xunit.log"
+sum=$(grep -E "Total: [0-9]+" "$out/xunit.log" | tail -1)
+n() { echo "$sum" | sed -nE "s/.*$1: ([0-9]+).*/\1/p"; }
+echo "$(( $(n Total) - $(n Failed) - $(n Errors) - $(n Skipped) )) passed, $(( $(n Failed) + $(n Errors) )) failed"
 exit $rc
