@@ -35,12 +35,14 @@ Module M_SCalc
     End Function
 
     ''' <summary>
-    ''' Only the X1 and Y1 tables are recalculated, and only when SWds_X1 is set.
+    ''' The X1 and Y1 tables, and the X2 and Y2 tables of a two-storey building, are recalculated
+    ''' only when SWds_X1 is set.
     ''' </summary>
     Public Function reCalcWallData()
         If SWds_X1 IsNot Nothing Then
             doRecalcWall(SWdt_X1, "X1")
             doRecalcWall(SWdt_Y1, "Y1")
+            If tINFOS.FlCnt > 0 And SWdt_X2 IsNot Nothing Then doRecalcWall(SWdt_X2, "X2") : doRecalcWall(SWdt_Y2, "Y2")
         End If
     End Function
 
