@@ -34,7 +34,7 @@ Public Class FrmNeedS
             ' With no add-row in the grid, rows come only from the input dialogs.
             dt.DefaultView.AllowNew = False
             gd.SetDataBinding(dt.DefaultView, "")
-            gd.CurrentRowIndex = 0
+            If dt.Rows.Count > 0 And gd.IsHandleCreated Then gd.CurrentRowIndex = 0 ' Mono's DataGrid throws on an empty grid or one not yet created (hidden tab)
         Catch ex As Exception
             MsgBoxErr("DataGrid設定時にエラーが発生しました。詳細：" & ex.Message)
         End Try
@@ -74,7 +74,7 @@ Public Class FrmNeedS
 
             dt.DefaultView.AllowNew = False
             gd.SetDataBinding(dt.DefaultView, "")
-            gd.CurrentRowIndex = 0
+            If dt.Rows.Count > 0 And gd.IsHandleCreated Then gd.CurrentRowIndex = 0
         Catch ex As Exception
             MsgBoxErr("DataGrid設定時にエラーが発生しました。詳細：" & ex.Message)
         End Try
@@ -324,6 +324,7 @@ Public Class FrmNeedS
 
             ' Only a "new" load appends the row. An "exist" load overwrites row tmpRow in place.
             If loadType = "new" Then
+                dg.DataSource = Nothing ' unbound while adding: Mono's DataGrid otherwise keeps its current row at 0
                 dt.Rows.Add(dr)
             End If
             dt.DefaultView.AllowNew = False

@@ -3369,8 +3369,8 @@ Module M_Common
     ''' <summary>
     ''' LotateLogFile moves the first file into the second at most once per day.
     ''' </summary>
-    Public TraceLogPath As String = "C:\Epdwa.log"
-    Public TraceLogBakPath As String = "C:\Epdwa_bak.log"
+    Public TraceLogPath As String = Application.StartupPath & "\Epdwa.log"
+    Public TraceLogBakPath As String = Application.StartupPath & "\Epdwa_bak.log"
 
     '程序用
     Public tInfo_Jiban() As Decimal = {1D, 1D, 1.5D}

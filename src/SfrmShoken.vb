@@ -148,7 +148,9 @@ NextStep:
 
         Else
             ' Clear keeps the columns and the table style, so the style is added to the grid only
-            ' once.
+            ' once. The grid is unbound while the rows are refilled (Mono's DataGrid otherwise loses
+            ' its current-row handling on the first added row).
+            dgShoken.DataSource = Nothing
             ShokenDt.Clear()
         End If
 

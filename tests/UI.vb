@@ -8,7 +8,8 @@ Imports System.Threading
 ''' </summary>
 Public Module UI
     Private ReadOnly work As New BlockingCollection(Of Action)
-    Private ReadOnly answers As New ConcurrentQueue(Of Action(Of Form))
+    Private ReadOnly answers As New ConcurrentQueue(Of DialogResult)
+    Private ReadOnly dialogs As New ConcurrentQueue(Of Action(Of Form))
     Private uiThread As Thread
     Private ReadOnly handled As New HashSet(Of Form)
     ''' <summary>Caption and text of every message box shown, in order.</summary>
@@ -35,14 +36,23 @@ Public Module UI
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
-    ''' <summary>Queues the handler of the next modal form (after the message boxes answered by default).</summary>
+    ''' <summary>Queues the handler of the next modal form that is not a message box (run once it is shown).</summary>
     Public Sub OnDialog(ByVal handler As Action(Of Form))
-        answers.Enqueue(handler)
+        dialogs.Enqueue(handler)
     End Sub
 
     ''' <summary>Queues an answer (OK, Yes, No...) for the next message box.</summary>
     Public Sub Answer(ByVal result As DialogResult)
-        OnDialog(Sub(f) f.DialogResult = result)
+        answers.Enqueue(result)
+    End Sub
+
+    ''' <summary>Raises a control's Click (LinkLabel: LinkClicked), as a mouse click does.</summary>
+    Public Sub Click(ByVal c As Control)
+        If TypeOf c Is LinkLabel Then
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New LinkLabelLinkClickedEventArgs(DirectCast(c, LinkLabel).Links(0))})
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        End If
     End Sub
 
     Private Sub Loop_()
@@ -56,15 +66,17 @@ Public Module UI
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse Not f.Visible OrElse Not handled.Add(f) Then Continue For
+        Dim forms = Application.OpenForms.Cast(Of Form).ToList()
+        For Each f In forms
             Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If msg IsNot Nothing Then Messages.Add(f.Text & ":" & CStr(msg.GetValue(f)))
-            Dim handler As Action(Of Form) = Nothing
-            If answers.TryDequeue(handler) Then
-                handler(f)
-            ElseIf msg IsNot Nothing Then
-                f.DialogResult = DialogResult.OK
+            ' A dialog is handled once its Load is over, i.e. when no box it opened is above it.
+            If Not f.Modal OrElse Not f.Visible OrElse (msg Is Nothing AndAlso f IsNot forms.Last()) OrElse Not handled.Add(f) Then Continue For
+            Dim r As DialogResult, handler As Action(Of Form) = Nothing
+            If msg IsNot Nothing Then
+                Messages.Add(f.Text & ":" & CStr(msg.GetValue(f)))
+                f.DialogResult = If(answers.TryDequeue(r), r, DialogResult.OK)
+            ElseIf dialogs.TryDequeue(handler) Then
+                f.BeginInvoke(handler, f)
             Else
                 f.Close()
             End If
