@@ -147,6 +147,7 @@ NextX1:
             ''===筋交=================================================''
             If flTRSINFO_1 Is Nothing = False Then
                 For i = 0 To UBound(flTRSINFO_1)
+                    If flTRSINFO_1(i).la = 0 Then Exit For
                     X3 = CDbl(flTRSINFO_1(i).x1 * CDec(tINFOS.Bairitu))
                     X4 = CDbl(flTRSINFO_1(i).x2 * CDec(tINFOS.Bairitu))
                     X = CDbl(flTRSINFO_1(i).x3 * CDec(tINFOS.Bairitu)) '筋交幅
@@ -216,6 +217,7 @@ NextX2:
                 ''===筋交=================================================''
                 If flTRSINFO_2 Is Nothing = False Then
                     For i = 0 To UBound(flTRSINFO_2)
+                        If flTRSINFO_2(i).la = 0 Then Exit For
                         X3 = CDbl(flTRSINFO_2(i).x1 * CDec(tINFOS.Bairitu))
                         X4 = CDbl(flTRSINFO_2(i).x2 * CDec(tINFOS.Bairitu))
                         X = CDbl(flTRSINFO_2(i).x3 * CDec(tINFOS.Bairitu)) '筋交幅

@@ -358,6 +358,7 @@ Partial Module M_Seimitsu
             If Not flTRSINFO_1 Is Nothing Then
                 rr1 = 44
                 For i = 0 To flTRSINFO_1.Length - 1
+                    If flTRSINFO_1(i).la = 0 Then Exit For
                     x1 = flTRSINFO_1(i).x1
                     x2 = flTRSINFO_1(i).x2
                     x3 = flTRSINFO_1(i).x3
@@ -425,8 +426,7 @@ Partial Module M_Seimitsu
                 If Not flTRSINFO_2 Is Nothing Then
                     For i = 0 To flTRSINFO_2.Length - 1
                         ' The storey 2 triangles end at the first entry whose la is 0, and nothing
-                        ' after it is written. The storey 1 loop has no such stop and writes every
-                        ' entry.
+                        ' after it is written, as on storey 1.
                         If flTRSINFO_2(i).la = 0 Then
                             Exit For
                         End If
