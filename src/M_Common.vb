@@ -217,9 +217,13 @@ Module M_Common
             SWds_Y2 = Nothing
             SWdt_Y2 = Nothing
 
+            SCds_X1 = Nothing
             SCdt_X1 = Nothing
+            SCds_X2 = Nothing
             SCdt_X2 = Nothing
+            SCds_Y1 = Nothing
             SCdt_Y1 = Nothing
+            SCds_Y2 = Nothing
             SCdt_Y2 = Nothing
 
             kakubuINFO = New KAKUBU_INFO

@@ -435,7 +435,7 @@ Public Class SfrmCT
 
         Dim rtn As DialogResult
 
-        rtn = MsgBoxYN("選択されているデータを削除します。よろしいですか？", "YN")
+        rtn = MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q")
 
         ' Only No cancels. Any other result goes on to delete the row.
         If rtn = DialogResult.No Then Exit Function

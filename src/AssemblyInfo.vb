@@ -1,0 +1,2 @@
+' テストプロジェクトからモジュールと画面のコントロールを使う
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("EPDWAP.Tests")>
