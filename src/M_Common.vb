@@ -201,6 +201,8 @@ Module M_Common
 
             flSINFO_1 = Nothing
             flSINFO_2 = Nothing
+            ReDim flTRSINFO_1(0)
+            ReDim flTRSINFO_2(0)
 
             Sds01 = Nothing
             Sdt01 = Nothing
