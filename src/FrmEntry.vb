@@ -43,7 +43,7 @@ Public Class FrmEntry
                     retstr = True
                     Exit For
 
-                ElseIf InStr(txtEntryNo.Text, "S") > 0 And txtEntryName.Text = entryList(i).entryName And txtEntryName.Text <> "" Then
+                ElseIf InStr(txtEntryNo.Text, "S") > 0 And txtEntryName.Text = entryList(i).entryName And txtEntryName.Text <> "" And txtEntryName2.Text = entryList(i).entryName2 Then
                     '一致：自治体
                     retstr = True
                     Exit For

@@ -53,6 +53,11 @@ Public Class EntryTests
     Public Sub MunicipalityRegistersWithSurnameOnly()
         UI.Run(Sub()
                    Cleanup()
+                   ' a 名 typed for a municipality would not match at the next start: refused
+                   Dim e As New FrmEntry
+                   setEntryList()
+                   e.txtEntryNo.Text = "101S002" : e.txtEntryName.Text = "下田市" : e.txtEntryName2.Text = "名"
+                   Assert.False(e.checkEntryData())
                    Dim p1 = Start("101S002", "下田市")
                    Dim p2 = Start()
                    Try
