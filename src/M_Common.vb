@@ -201,6 +201,8 @@ Module M_Common
 
             flSINFO_1 = Nothing
             flSINFO_2 = Nothing
+            ReDim flTRSINFO_1(0)
+            ReDim flTRSINFO_2(0)
 
             Sds01 = Nothing
             Sdt01 = Nothing
@@ -218,9 +220,13 @@ Module M_Common
             SWdt_Y2 = Nothing
             SWds_N1 = Nothing : SWdt_N1 = Nothing : SWds_N2 = Nothing : SWdt_N2 = Nothing
 
+            SCds_X1 = Nothing
             SCdt_X1 = Nothing
+            SCds_X2 = Nothing
             SCdt_X2 = Nothing
+            SCds_Y1 = Nothing
             SCdt_Y1 = Nothing
+            SCds_Y2 = Nothing
             SCdt_Y2 = Nothing
 
             kakubuINFO = New KAKUBU_INFO
@@ -3370,8 +3376,8 @@ Module M_Common
     ''' <summary>
     ''' LotateLogFile moves the first file into the second at most once per day.
     ''' </summary>
-    Public TraceLogPath As String = "C:\Epdwa.log"
-    Public TraceLogBakPath As String = "C:\Epdwa_bak.log"
+    Public TraceLogPath As String = Application.StartupPath & "\Epdwa.log"
+    Public TraceLogBakPath As String = Application.StartupPath & "\Epdwa_bak.log"
 
     '程序用
     Public tInfo_Jiban() As Decimal = {1D, 1D, 1.5D}
