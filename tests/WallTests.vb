@@ -24,17 +24,13 @@ Public Class WallTests
     Public Sub WallsEnteredThroughTheDialog()
         UI.Run(Sub()
                    Dim w As SfrmWallT = NewWallScreen()
-                   ' posted to the dialog's own loop, so that its error box is answered by the timer
-                   UI.OnDialog(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                                          Try
-                                                                              Fill(f, "1", "0", "0", "", "G101")
-                                                                              Fill(f, "1", "0", "0", "2")
-                                                                              CType(f, SfrmWallDetail).btnClear.PerformClick()
-                                                                              Fill(f, "2", "0", "3.64", "1", "", "", "N101")
-                                                                          Finally
-                                                                              f.Close()
-                                                                          End Try
-                                                                      End Sub)))
+                   UI.OnDialog(Sub(f)
+                                   Fill(f, "1", "0", "0", "", "G101")
+                                   Fill(f, "1", "0", "0", "2")
+                                   CType(f, SfrmWallDetail).btnClear.PerformClick()
+                                   Fill(f, "2", "0", "3.64", "1", "", "", "N101")
+                                   f.Close()
+                               End Sub)
                    w.btnDetail.PerformClick()
                    Assert.Equal("エラー:壁No・座標・壁長・基礎・接合部はすべてセットして下さい", UI.Messages.Last())
                    Assert.Equal("G101", SWdt_X1.Rows(0)("W1code"))
