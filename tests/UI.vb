@@ -62,6 +62,12 @@ Public Module UI
         For Each a In work.GetConsumingEnumerable()
             a()
             Application.DoEvents()
+            ' Dialogs shown with ShowDialog are hidden, not disposed: dispose them here, as Mono's
+            ' finalizer of an owned form crashes the process.
+            For Each f In handled
+                If Not f.IsDisposed Then f.Dispose()
+            Next
+            handled.Clear()
         Next
     End Sub
 
