@@ -35,11 +35,13 @@ Public Class ColumnTests
                    UI.Messages.Clear()
                    Detail("", 0, 0) : ct.btnDetail.PerformClick()
                    Assert.Equal(1, SCdt_X1.Rows.Count) : Assert.Contains("エラー:柱Noと座標はすべてセットして下さい", UI.Messages)
-                   ' deleting asks: No keeps the row, Yes deletes it
+                   ' deleting the selected second row asks: No keeps it, Yes deletes it
+                   Detail("5", 0, 0) : ct.btnDetail.PerformClick()
+                   ct.gdX1.CurrentRowIndex = 1
                    UI.Answer(DialogResult.No) : ct.btnDel.PerformClick()
-                   Assert.Equal(1, SCdt_X1.Rows.Count)
+                   Assert.Equal(2, SCdt_X1.Rows.Count)
                    UI.Answer(DialogResult.Yes) : ct.btnDel.PerformClick()
-                   Assert.Equal(0, SCdt_X1.Rows.Count)
+                   Assert.Equal(1, SCdt_X1.Rows.Count) : Assert.Equal("H501", SCdt_X1.Rows(0)("Code"))
                    ct.Close()
                    ' toolbar 新規 then the column screen again
                    releaseGlobals()
