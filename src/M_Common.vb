@@ -218,7 +218,10 @@ Module M_Common
             SWdt_X2 = Nothing
             SWds_Y2 = Nothing
             SWdt_Y2 = Nothing
-            SWds_N1 = Nothing : SWdt_N1 = Nothing : SWds_N2 = Nothing : SWdt_N2 = Nothing
+            SWds_N1 = Nothing
+            SWdt_N1 = Nothing
+            SWds_N2 = Nothing
+            SWdt_N2 = Nothing
 
             SCds_X1 = Nothing
             SCdt_X1 = Nothing

@@ -102,8 +102,14 @@ Module M_List
         ReDim hashiraList(dat.GetUpperBound(0))
         For i As Integer = 0 To dat.GetUpperBound(0)
             With hashiraList(i)
-                .Code = dat(i, 0) : .Zai = dat(i, 1) : .Shoukei = dat(i, 2) : .Leng = dat(i, 3)
-                .W_P = dat(i, 4) : .C_P = dat(i, 5) : .C_S = dat(i, 6) : .outFlag = CInt(dat(i, 7))
+                .Code = dat(i, 0)
+                .Zai = dat(i, 1)
+                .Shoukei = dat(i, 2)
+                .Leng = dat(i, 3)
+                .W_P = dat(i, 4)
+                .C_P = dat(i, 5)
+                .C_S = dat(i, 6)
+                .outFlag = CInt(dat(i, 7))
             End With
         Next
     End Sub
@@ -138,8 +144,11 @@ Module M_List
         wallListP.Clear()
         For i As Integer = 0 To dat.GetUpperBound(0)
             Dim w As WALL_LIST
-            w.code = dat(i, 0) : w.category = dat(i, 1) : w.name = dat(i, 2)
-            w.kijunT = dat(i, 3) : w.gousei = dat(i, 3) * 120
+            w.code = dat(i, 0)
+            w.category = dat(i, 1)
+            w.name = dat(i, 2)
+            w.kijunT = dat(i, 3)
+            w.gousei = dat(i, 3) * 120
             wallListP.Add(w)
         Next
         '利用者の壁仕様（部材設定、BUZAI.ini）

@@ -42,7 +42,10 @@ Module M_SCalc
         If SWds_X1 IsNot Nothing Then
             doRecalcWall(SWdt_X1, "X1")
             doRecalcWall(SWdt_Y1, "Y1")
-            If tINFOS.FlCnt > 0 And SWdt_X2 IsNot Nothing Then doRecalcWall(SWdt_X2, "X2") : doRecalcWall(SWdt_Y2, "Y2")
+            If tINFOS.FlCnt > 0 And SWdt_X2 IsNot Nothing Then
+                doRecalcWall(SWdt_X2, "X2")
+                doRecalcWall(SWdt_Y2, "Y2")
+            End If
         End If
     End Function
 

@@ -35,8 +35,13 @@ Public Class SfrmCDetail
     Private Sub cmbHashira_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHashira.SelectedIndexChanged
         If cmbHashira.SelectedIndex < 0 Then Exit Sub
         With hashiraList(cmbHashira.SelectedIndex)
-            txtCode.Text = .Code : txtZai.Text = .Zai : txtKei.Text = .Shoukei : txtLeng.Text = .Leng
-            txtW_P.Text = .W_P : txtbaseP.Text = .C_P : txtbaseS.Text = .C_S
+            txtCode.Text = .Code
+            txtZai.Text = .Zai
+            txtKei.Text = .Shoukei
+            txtLeng.Text = .Leng
+            txtW_P.Text = .W_P
+            txtbaseP.Text = .C_P
+            txtbaseS.Text = .C_S
         End With
     End Sub
 

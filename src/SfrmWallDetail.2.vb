@@ -50,7 +50,12 @@ Partial Public Class SfrmWallDetail
     ''' </summary>
     Friend Sub setRow(ByVal dr As DataRow, ByVal all As Boolean)
         Dim p As TextBox()() = rowParts()
-        If all Then cmbWname.Text = dr("Wname") : txtWx.Text = dr("Wx") & "" : txtWy.Text = dr("Wy") & "" : txtWlen.Text = dr("Wlen") & ""
+        If all Then
+            cmbWname.Text = dr("Wname")
+            txtWx.Text = dr("Wx") & ""
+            txtWy.Text = dr("Wy") & ""
+            txtWlen.Text = dr("Wlen") & ""
+        End If
         ' コードの後に名称・耐力・剛性を入れるので、ファイルの値が一覧の値に優先する
         For i As Integer = 0 To 4
             For j As Integer = 0 To 3
@@ -77,26 +82,36 @@ Partial Public Class SfrmWallDetail
         ' getKabe_Data が読み込む値と同じ形で、表の列順（46列）に並べる
         Dim v(45) As String, sp As Decimal, ss As Decimal
         Dim p As TextBox()() = rowParts()
-        v(0) = cmbWname.Text : v(1) = ketaMake(txtWx.Text, 3) : v(2) = ketaMake(txtWy.Text, 3)
+        v(0) = cmbWname.Text
+        v(1) = ketaMake(txtWx.Text, 3)
+        v(2) = ketaMake(txtWy.Text, 3)
         For i As Integer = 0 To 4
             v(pCol(i)) = If(i = 1 Or i = 2, p(i)(0).Text.ToUpper(), p(i)(0).Text)
             v(pCol(i) + 1) = p(i)(1).Text
             v(pCol(i) + 2) = ketaMake(Val(p(i)(2).Text), 1)
             v(pCol(i) + 3) = ketaMake(Val(p(i)(3).Text), 2)
-            sp += v(pCol(i) + 2) : ss += v(pCol(i) + 3)
+            sp += v(pCol(i) + 2)
+            ss += v(pCol(i) + 3)
         Next
-        v(11) = txtJikuf.Text : v(16) = txtJikuf2.Text
+        v(11) = txtJikuf.Text
+        v(16) = txtJikuf2.Text
         v(25) = ketaMake(txtWlen.Text, 3)
         v(26) = If(Val(txtKaikou.Text) > 0, ketaMake(txtKaikou.Text, 3), "")
         v(27) = If(Val(txtKo.Text) > 0, ketaMake(txtKo.Text, 2), "")
         ' SumPw は軸組1・軸組2 を含む基準耐力の合計（doRecalcWall）
-        v(28) = ketaMake(sp, 2) : v(29) = ketaMake(ss, 2)
-        v(30) = txtKiso.Text : v(31) = txtSetsugo.Text
+        v(28) = ketaMake(sp, 2)
+        v(29) = ketaMake(ss, 2)
+        v(30) = txtKiso.Text
+        v(31) = txtSetsugo.Text
         ' 32-35（cf, cdw, Pwi, Swi）は reCalcWallData が求める。36 SujiIdx, 39 SujiIdx2 は Nothing（既存値のまま）
         v(37) = cmbKabeRekka.SelectedIndex
         v(38) = If(v(26) = "", "-1", CStr(cmbKaikou.SelectedIndex))
-        v(40) = txtJL1.Text : v(41) = txtJHo1.Text : v(42) = txtJLd1.Text
-        v(43) = txtJL2.Text : v(44) = txtJHo2.Text : v(45) = txtJLd2.Text
+        v(40) = txtJL1.Text
+        v(41) = txtJHo1.Text
+        v(42) = txtJLd1.Text
+        v(43) = txtJL2.Text
+        v(44) = txtJHo2.Text
+        v(45) = txtJLd2.Text
 
         ' datJiku2 はファイルの追加列（軸組2 の 12-16 と 39-45）、datVal はその他の列
         For i As Integer = 0 To 45
@@ -112,10 +127,19 @@ Partial Public Class SfrmWallDetail
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Call datClear(Me)
-        cmbKaikou.SelectedIndex = 0 : cmbKiso.SelectedIndex = 0 : cmbSetsugo.SelectedIndex = 0 : cmbKabeRekka.SelectedIndex = 0
+        cmbKaikou.SelectedIndex = 0
+        cmbKiso.SelectedIndex = 0
+        cmbSetsugo.SelectedIndex = 0
+        cmbKabeRekka.SelectedIndex = 0
         Call cmb_SelectedIndexChanged(Nothing, Nothing)
-        If nArray Is Nothing Then cmbWname.Text = "" : Exit Sub
-        cmbWname.Text = nArray(0) : txtWx.Text = nArray(1) : txtWy.Text = nArray(2) : txtWlen.Text = nArray(3)
+        If nArray Is Nothing Then
+            cmbWname.Text = ""
+            Exit Sub
+        End If
+        cmbWname.Text = nArray(0)
+        txtWx.Text = nArray(1)
+        txtWy.Text = nArray(2)
+        txtWlen.Text = nArray(3)
     End Sub
 
     Private Sub datClear(ByVal p As Control)
@@ -153,9 +177,19 @@ Partial Public Class SfrmWallDetail
         l.AddRange(wallListOrg)
         For Each p As TextBox() In ps()
             If p(0) Is sender Then
-                If p(0).Text = "" Then p(1).Text = "" : p(2).Text = "" : p(3).Text = "" : Exit Sub
+                If p(0).Text = "" Then
+                    p(1).Text = ""
+                    p(2).Text = ""
+                    p(3).Text = ""
+                    Exit Sub
+                End If
                 For Each w As WALL_LIST In l
-                    If w.code <> "" AndAlso UCase(w.code) = UCase(p(0).Text) Then p(1).Text = w.name : p(2).Text = ketaMake(w.kijunT, 1) : p(3).Text = ketaMake(w.gousei, 2) : Exit Sub
+                    If w.code <> "" AndAlso UCase(w.code) = UCase(p(0).Text) Then
+                        p(1).Text = w.name
+                        p(2).Text = ketaMake(w.kijunT, 1)
+                        p(3).Text = ketaMake(w.gousei, 2)
+                        Exit Sub
+                    End If
                 Next
             End If
         Next
@@ -169,7 +203,10 @@ Partial Public Class SfrmWallDetail
     End Sub
 
     Private Sub setJD(ByVal ho As TextBox, ByVal ld As TextBox, ByVal jd As TextBox, ByVal f As TextBox)
-        If Val(ho.Text) <= 0 Or Val(ld.Text) <= 0 Then jd.Text = "" : Exit Sub
+        If Val(ho.Text) <= 0 Or Val(ld.Text) <= 0 Then
+            jd.Text = ""
+            Exit Sub
+        End If
         Dim r As Decimal = Val(ho.Text) / Val(ld.Text)
         jd.Text = ketaMake(r, 2)
         f.Text = ketaMake(If(r >= 3.5, 3.5 / r, 1), 3)
@@ -186,7 +223,10 @@ Partial Public Class SfrmWallDetail
         Dim c() As Control = {cmbWname, txtWx, txtWy, txtWlen, txtWall1Code, txtWakuWall1Code, txtJikuCode, txtWakuJikuCode, txtJikuCode2, _
             txtDokabeCode, txtWall2Code, txtWakuWall2Code, cmbKaikou, txtKaikou, cmbKiso, cmbSetsugo, cmbKabeRekka, btnExec}
         For i As Integer = Array.IndexOf(c, sender) + 1 To c.Length - 1
-            If c(i).Visible And c(i).Enabled Then c(i).Focus() : Exit Sub
+            If c(i).Visible And c(i).Enabled Then
+                c(i).Focus()
+                Exit Sub
+            End If
         Next
     End Sub
 End Class

@@ -153,7 +153,10 @@ Partial Public Class SfrmWallT
         Dim d() As DataTable = dts()
         Dim p() As TextBox = {txtPwiX1, txtPwiY1, txtPwiX2, txtPwiY2}, s() As TextBox = {txtSwiX1, txtSwiY1, txtSwiX2, txtSwiY2}
         For i As Integer = 0 To 3
-            If d(i) IsNot Nothing Then p(i).Text = ketaMake(getPwSum(d(i), 34), 2) : s(i).Text = ketaMake(getSwSum(d(i), 35), 2)
+            If d(i) IsNot Nothing Then
+                p(i).Text = ketaMake(getPwSum(d(i), 34), 2)
+                s(i).Text = ketaMake(getSwSum(d(i), 35), 2)
+            End If
         Next
     End Sub
 #End Region
@@ -199,7 +202,9 @@ Partial Public Class SfrmWallT
         ' 下のボタンは壁の表のタブで使う（2Fは2階建てのみ）
         Dim k As Integer = TabC.SelectedIndex
         btnDetail.Enabled = k < 2 Or (k < 4 And tINFOS.FlCnt > 0)
-        btnEdit.Enabled = btnDetail.Enabled : btnDel.Enabled = btnDetail.Enabled : btnSort.Enabled = btnDetail.Enabled
+        btnEdit.Enabled = btnDetail.Enabled
+        btnDel.Enabled = btnDetail.Enabled
+        btnSort.Enabled = btnDetail.Enabled
         If k > 3 Then Call setNLbl(k - 4)
     End Sub
 
@@ -306,17 +311,28 @@ Partial Public Class SfrmWallT
         Else
             dr = dt.Select("Nno = " & t(0).Text)(0)
         End If
-        dr("Xs") = ketaMake(p(1), 3) : dr("Ys") = ketaMake(p(2), 3) : dr("Xe") = ketaMake(p(3), 3) : dr("Ye") = ketaMake(p(4), 3)
+        dr("Xs") = ketaMake(p(1), 3)
+        dr("Ys") = ketaMake(p(2), 3)
+        dr("Xe") = ketaMake(p(3), 3)
+        dr("Ye") = ketaMake(p(4), 3)
         dr("Wlen") = ketaMake(Math.Sqrt((p(3) - p(1)) ^ 2 + (p(4) - p(2)) ^ 2), 3)
-        dr("X_xs") = ketaMake(Math.Min(p(1), p(3)), 3) : dr("X_ys") = ketaMake((p(2) + p(4)) / 2, 3) : dr("X_Wlen") = ketaMake(Math.Abs(p(3) - p(1)), 3)
-        dr("Y_xs") = ketaMake((p(1) + p(3)) / 2, 3) : dr("Y_ys") = ketaMake(Math.Min(p(2), p(4)), 3) : dr("Y_Wlen") = ketaMake(Math.Abs(p(4) - p(2)), 3)
+        dr("X_xs") = ketaMake(Math.Min(p(1), p(3)), 3)
+        dr("X_ys") = ketaMake((p(2) + p(4)) / 2, 3)
+        dr("X_Wlen") = ketaMake(Math.Abs(p(3) - p(1)), 3)
+        dr("Y_xs") = ketaMake((p(1) + p(3)) / 2, 3)
+        dr("Y_ys") = ketaMake(Math.Min(p(2), p(4)), 3)
+        dr("Y_Wlen") = ketaMake(Math.Abs(p(4) - p(2)), 3)
         dr("Sita") = ketaMake(Math.Atan2(p(4) - p(2), p(3) - p(1)) * 180 / Math.PI, 1)
         If dr.RowState = DataRowState.Detached Then Call addRow(dt, dr)
         t(0).Text = dr("Nno")
         '作成済みの成分は位置と長さを合わせる
         For j As Integer = 0 To 1
             Dim c As DataRow = compRow(k, j), q As String = If(j = 0, "X_", "Y_")
-            If c IsNot Nothing Then c("Wx") = dr(q & "xs") : c("Wy") = dr(q & "ys") : c("Wlen") = dr(q & "Wlen")
+            If c IsNot Nothing Then
+                c("Wx") = dr(q & "xs")
+                c("Wy") = dr(q & "ys")
+                c("Wlen") = dr(q & "Wlen")
+            End If
         Next
         Call reCalcWallData()
         Call setSum()
