@@ -17,15 +17,20 @@ Public Class AreaTests
     <Fact>
     Public Sub RectanglesBalconyAndTriangleGiveS1S2()
         UI.Run(Sub()
-                   releaseGlobals() : targetFileName = "new"
-                   tINFOS.Name = "面積邸" : tINFOS.FlCnt = 1
+                   releaseGlobals()
+                   targetFileName = "new"
+                   tINFOS.Name = "面積邸"
+                   tINFOS.FlCnt = 1
                    UI.Messages.Clear()
                    UI.OnDialog(Sub(f)
                                    Dim n = DirectCast(f, FrmNeedS)
                                    Const SQ = "txt_lx,txt_ly,txt_a,txt_b,chkBal"
                                    Input(SQ, {"0", "0", "", "", "0"}, {"0", "0", "3.64", "5.46", "0"}, {"0", "5.46", "1.82", "0.91", "1"}, {"3.64", "4", "2", "1", "0"})
                                    UI.Click(n.linkSq)
-                                   n.gd1.CurrentRowIndex = 2 : UI.Click(n.gd1) : UI.Answer(DialogResult.Yes) : n.btnDelete.PerformClick()
+                                   n.gd1.CurrentRowIndex = 2
+                                   UI.Click(n.gd1)
+                                   UI.Answer(DialogResult.Yes)
+                                   n.btnDelete.PerformClick()
                                    Input("txt_x1,txt_y1,txt_x2,txt_y2,txt_x3,txt_y3", {"3.64", "0", "6.64", "0", "3.64", "4"})
                                    UI.Click(n.linkTr)
                                    n.tabS.SelectedIndex = 1
@@ -34,7 +39,8 @@ Public Class AreaTests
                                    n.btnSave.PerformClick()
                                End Sub)
                    Using m As New FrmMenuMain
-                       m.Show() : m.btnSMenseki.PerformClick()
+                       m.Show()
+                       m.btnSMenseki.PerformClick()
                    End Using
                    Assert.Equal({"エラー:座標はすべてセットして下さい", "確認:選択されているデータを削除します。よろしいですか？"}, UI.Messages)
                    Assert.Equal(26.537D, needTINFO.S1)

@@ -7,10 +7,17 @@ Public Class EntryTests
             UI.OnDialog(Sub(f)
                             Dim e = DirectCast(f, FrmEntry)
                             For Each s In If(wrong, {"誤", sei}, {sei})
-                                e.txtEntryNo.Text = no : e.txtEntryName.Text = s : e.txtEntryName2.Text = mei
+                                e.txtEntryNo.Text = no
+                                e.txtEntryName.Text = s
+                                e.txtEntryName2.Text = mei
                                 e.btnCheck.PerformClick()
                             Next
-                            If e.btnEntry.Visible Then UI.Answer(DialogResult.Yes) : e.btnEntry.PerformClick() Else e.btnClose.PerformClick()
+                            If e.btnEntry.Visible Then
+                                UI.Answer(DialogResult.Yes)
+                                e.btnEntry.PerformClick()
+                            Else
+                                e.btnClose.PerformClick()
+                            End If
                         End Sub)
         End If
         sindanINFO = Nothing
@@ -21,9 +28,15 @@ Public Class EntryTests
 
     Private Sub Cleanup(ParamArray ps() As StartParent)
         For Each p In ps
-            If Not p.IsDisposed Then p.Close() : p.Dispose()
+            If Not p.IsDisposed Then
+                p.Close()
+                p.Dispose()
+            End If
         Next
-        If File.Exists(reg) Then File.SetAttributes(reg, FileAttributes.Normal) : File.Delete(reg)
+        If File.Exists(reg) Then
+            File.SetAttributes(reg, FileAttributes.Normal)
+            File.Delete(reg)
+        End If
     End Sub
 
     Private Function HasMenu(ByVal p As StartParent) As Boolean
@@ -56,7 +69,9 @@ Public Class EntryTests
                    ' a 名 typed for a municipality would not match at the next start: refused
                    Dim e As New FrmEntry
                    setEntryList()
-                   e.txtEntryNo.Text = "101S002" : e.txtEntryName.Text = "下田市" : e.txtEntryName2.Text = "名"
+                   e.txtEntryNo.Text = "101S002"
+                   e.txtEntryName.Text = "下田市"
+                   e.txtEntryName2.Text = "名"
                    Assert.False(e.checkEntryData())
                    Dim p1 = Start("101S002", "下田市")
                    Dim p2 = Start()

@@ -2,7 +2,8 @@ Public Class LogTests
     <Fact>
     Public Sub LogEntryIsWrittenAndRotatedToBackup()
         UI.Run(Sub()
-                   File.Delete(TraceLogPath) : File.Delete(TraceLogBakPath)
+                   File.Delete(TraceLogPath)
+                   File.Delete(TraceLogBakPath)
                    Try
                        C_Trace.LogOut("ER", "ログ出力の確認")
                        Assert.Contains("ER: ログ出力の確認", File.ReadAllText(TraceLogPath))
@@ -10,7 +11,8 @@ Public Class LogTests
                        Assert.False(File.Exists(TraceLogPath))
                        Assert.Contains("ER: ログ出力の確認", File.ReadAllText(TraceLogBakPath))
                    Finally
-                       File.Delete(TraceLogPath) : File.Delete(TraceLogBakPath)
+                       File.Delete(TraceLogPath)
+                       File.Delete(TraceLogBakPath)
                    End Try
                End Sub)
     End Sub

@@ -10,8 +10,10 @@ Public Class OrgWallTests
                        Dim f As New SfrmOrgWallSet
                        f.Show()
                        Dim c = Function(n As String) f.Controls.Find(n, True)(0)
-                       c("txtCode").Text = "X901" : CType(c("cmbShubetu"), ComboBox).SelectedIndex = 2
-                       c("txtKijunT").Text = "2.50" : c("txtGousei").Text = "300.00"
+                       c("txtCode").Text = "X901"
+                       CType(c("cmbShubetu"), ComboBox).SelectedIndex = 2
+                       c("txtKijunT").Text = "2.50"
+                       c("txtGousei").Text = "300.00"
                        CType(c("btnSave"), Button).PerformClick()
                        Assert.Equal("エラー:壁コードと箇所名/仕様を入力して下さい。", UI.Messages.Last())
                        Assert.False(File.Exists(ini))
@@ -23,8 +25,10 @@ Public Class OrgWallTests
                        Call New SfrmOrgWallSet().getBuzaiDat()
                        Dim w = wallListOrg(0)
                        Assert.Equal({"X901", 2, "構造用合板 厚9mm", 2.5D, 300D}, {w.code, w.category, w.name, w.kijunT, w.gousei})
-                       SWdt_X1 = New DataTable : setWallSeiDt(SWdt_X1)
-                       SWdt_Y1 = New DataTable : setWallSeiDt(SWdt_Y1)
+                       SWdt_X1 = New DataTable
+                       setWallSeiDt(SWdt_X1)
+                       SWdt_Y1 = New DataTable
+                       setWallSeiDt(SWdt_Y1)
                        Assert.True(printSeiExcelFile(New SfrmReport, True))
                    Finally
                        File.Delete(ini)

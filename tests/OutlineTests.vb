@@ -2,23 +2,40 @@ Public Class OutlineTests
     <Fact>
     Public Sub OutlineLandsInTINFOS()
         UI.Run(Sub()
-                   releaseGlobals() : targetFileName = ""
+                   releaseGlobals()
+                   targetFileName = ""
                    UI.Messages.Clear()
                    Dim vals As String() = Nothing
                    UI.OnDialog(Sub(f) DirectCast(f, FrmChkSaveData_Gen).btnNewDat.PerformClick())
                    UI.OnDialog(Sub(f)
                                    Dim s = DirectCast(f, SfrmInfo)
-                                   s.txtName.Text = "耐震太郎邸" : s.rdZai.Checked = True : s.rdZoukai1.Checked = True : s.rdJisin.Checked = True
-                                   s.cmbFlCnt.SelectedIndex = 1 : s.txtKaiH1.Text = "2.90" : s.txtKaiH2.Text = "2.70" : s.txtYaneKoubai.Text = "4"
-                                   s.cmbSiyou.SelectedIndex = 1 : s.cmbTiiki.Text = "0.9" : s.cmbJiban.SelectedIndex = 1
-                                   s.cmbKeijou1.SelectedIndex = 2 : s.cmbKeijou2.SelectedIndex = 1 : s.cmbKonStc.SelectedIndex = 1 : s.cmbKiso.SelectedIndex = 1
-                                   s.txtYukaSita.Text = "3" : s.txtYaneSita2.Text = "13" : s.txtYaneSita1.Text = "15" : s.txtKoumen2.Text = "17"
-                                   s.txtKoumen1.Text = "14" : s.txtKoumen1.Text = "20"
+                                   s.txtName.Text = "耐震太郎邸"
+                                   s.rdZai.Checked = True
+                                   s.rdZoukai1.Checked = True
+                                   s.rdJisin.Checked = True
+                                   s.cmbFlCnt.SelectedIndex = 1
+                                   s.txtKaiH1.Text = "2.90"
+                                   s.txtKaiH2.Text = "2.70"
+                                   s.txtYaneKoubai.Text = "4"
+                                   s.cmbSiyou.SelectedIndex = 1
+                                   s.cmbTiiki.Text = "0.9"
+                                   s.cmbJiban.SelectedIndex = 1
+                                   s.cmbKeijou1.SelectedIndex = 2
+                                   s.cmbKeijou2.SelectedIndex = 1
+                                   s.cmbKonStc.SelectedIndex = 1
+                                   s.cmbKiso.SelectedIndex = 1
+                                   s.txtYukaSita.Text = "3"
+                                   s.txtYaneSita2.Text = "13"
+                                   s.txtYaneSita1.Text = "15"
+                                   s.txtKoumen2.Text = "17"
+                                   s.txtKoumen1.Text = "14"
+                                   s.txtKoumen1.Text = "20"
                                    vals = {s.txtYukaSitaVal.Text, s.txtYaneSita2Val.Text, s.txtYaneSita1Val.Text, s.txtKoumen2Val.Text, s.txtKoumen1Val.Text}
                                    s.btnSave.PerformClick()
                                End Sub)
                    Using m As New FrmMenuMain
-                       m.Show() : m.btnSInfo.PerformClick()
+                       m.Show()
+                       m.btnSInfo.PerformClick()
                    End Using
                    Assert.Contains(UI.Messages, Function(m) m.Contains("1～12 または 17～25"))
                    Assert.Equal({"2.00", "0.70", "0.20", "0.80", "0.48"}, vals)

@@ -22,7 +22,9 @@ Public Class PrintTests
                        Report(Sub(f)
                                   DirectCast(f.Controls.Find("btnPreview", True)(0), Button).PerformClick()
                                   GetType(SfrmReport).GetMethod("linkDraw_LinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing})
-                                  For Each k In {"lblJtx2", "lblJty2", "lblJtx1", "lblJty1", "lblAllResult"} : sc.Add(Lbl(f, k)) : Next
+                                  For Each k In {"lblJtx2", "lblJty2", "lblJtx1", "lblJty1", "lblAllResult"}
+                                      sc.Add(Lbl(f, k))
+                                  Next
                               End Sub)
                        Assert.Empty(UI.Messages.Skip(m))
                        Dim g = Sheet("OutImage_DET", "Gaiyou")
@@ -47,7 +49,9 @@ Public Class PrintTests
                        Next
                    Finally
                        File.Delete(fn)
-                       For Each b In {"OutImage_DET", "OutDraw"} : File.Delete(Path.Combine(Path.GetTempPath(), b & ".print.txt")) : Next
+                       For Each b In {"OutImage_DET", "OutDraw"}
+                           File.Delete(Path.Combine(Path.GetTempPath(), b & ".print.txt"))
+                       Next
                    End Try
                End Sub)
     End Sub

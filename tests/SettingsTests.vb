@@ -6,12 +6,16 @@ Public Class SettingsTests
                    UI.Messages.Clear()
                    UI.OnDialog(Sub(f)
                                    Dim b = DirectCast(f, BFrmInit)
-                                   b.txtSindanYuubin1.Text = "420" : b.txtSindanYuubin2.Text = "0853"
-                                   b.txtSindanAddress.Text = "静岡市葵区追手町9-6" : b.txtSindanTel.Text = "054-221-2455"
-                                   b.txtSindanCompany.Text = "耐震設計事務所" : b.cmbGenChouName.SelectedIndex = 1
+                                   b.txtSindanYuubin1.Text = "420"
+                                   b.txtSindanYuubin2.Text = "0853"
+                                   b.txtSindanAddress.Text = "静岡市葵区追手町9-6"
+                                   b.txtSindanTel.Text = "054-221-2455"
+                                   b.txtSindanCompany.Text = "耐震設計事務所"
+                                   b.cmbGenChouName.SelectedIndex = 1
                                    For Each no In {"12345", "654321"}
                                        b.txtSoudanNo1.Text = no
-                                       UI.Answer(DialogResult.Yes) : b.btnSave.PerformClick()
+                                       UI.Answer(DialogResult.Yes)
+                                       b.btnSave.PerformClick()
                                    Next
                                End Sub)
                    Try

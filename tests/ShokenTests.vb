@@ -9,17 +9,22 @@ Public Class ShokenTests
                    UI.OnDialog(Sub(f)
                                    Dim s = DirectCast(f, SfrmShoken)
                                    For Each e In {({"基礎", "基礎を補修する"}), ({"屋根", "瓦を軽量化する" & vbCrLf & "金属板葺とする"})}
-                                       s.cmbCat.Text = e(0) : s.txtShoken_D.Text = e(1) : s.btnSave.PerformClick()
+                                       s.cmbCat.Text = e(0)
+                                       s.txtShoken_D.Text = e(1)
+                                       s.btnSave.PerformClick()
                                    Next
-                                   s.dgShoken.CurrentRowIndex = 1 : UI.Click(s.dgShoken)
-                                   s.btnSelect.PerformClick() : s.btnEnd.PerformClick()
+                                   s.dgShoken.CurrentRowIndex = 1
+                                   UI.Click(s.dgShoken)
+                                   s.btnSelect.PerformClick()
+                                   s.btnEnd.PerformClick()
                                End Sub)
                    Try
                        UI.Click(rep.linkShoken)
                        Assert.Equal({"基礎,基礎を補修する", "屋根,瓦を軽量化するC_R金属板葺とする"}, File.ReadAllLines(ini, Text.Encoding.Default))
                        Assert.Equal("既存の所見" & vbCrLf & "瓦を軽量化する" & vbCrLf & "金属板葺とする", rep.txtSonota.Text)
                    Finally
-                       rep.Dispose() : File.Delete(ini)
+                       rep.Dispose()
+                       File.Delete(ini)
                    End Try
                End Sub)
     End Sub

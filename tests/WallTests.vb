@@ -2,7 +2,12 @@ Public Class WallTests
     ' Fills the wall detail dialog (壁No, X, Y, 壁長, then part codes looked up in the lists) and presses 決定.
     Private Sub Fill(ByVal f As Form, ByVal no As String, ByVal x As String, ByVal y As String, ByVal len As String, ByVal ParamArray codes() As String)
         Dim d As SfrmWallDetail = CType(f, SfrmWallDetail)
-        If d.cmbWname.Enabled Then d.cmbWname.Text = no : d.txtWx.Text = x : d.txtWy.Text = y : d.txtWlen.Text = len
+        If d.cmbWname.Enabled Then
+            d.cmbWname.Text = no
+            d.txtWx.Text = x
+            d.txtWy.Text = y
+            d.txtWlen.Text = len
+        End If
         Dim c() As TextBox = {d.txtWall1Code, d.txtJikuCode, d.txtWall2Code}
         For i As Integer = 0 To codes.Length - 1
             c(i).Text = codes(i)
@@ -75,7 +80,10 @@ Public Class WallTests
         UI.Run(Sub()
                    Dim w As SfrmWallT = NewWallScreen()
                    w.TabC.SelectedIndex = 4
-                   w.txtXs.Text = "1" : w.txtYs.Text = "1" : w.txtXe.Text = "4" : w.txtYe.Text = "5"
+                   w.txtXs.Text = "1"
+                   w.txtYs.Text = "1"
+                   w.txtXe.Text = "4"
+                   w.txtYe.Text = "5"
                    w.cmbEntry.PerformClick()
                    Dim n As DataRow = SWdt_N1.Rows(0)
                    Assert.Equal({301, "5.000", "3.000", "4.000", "1.000", "3.000"}, {n("Nno"), n("Wlen"), n("X_Wlen"), n("Y_Wlen"), n("X_xs"), n("X_ys")})

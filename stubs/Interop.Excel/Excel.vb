@@ -35,7 +35,9 @@ Namespace Microsoft.Office.Interop.Excel
         Friend F As String
         Public ReadOnly Property Worksheets As Sheets
         Friend Sub New(b As HSSFWorkbook, f As String)
-            Me.B = b : Me.F = f : Worksheets = New Sheets(Me)
+            Me.B = b
+            Me.F = f
+            Worksheets = New Sheets(Me)
         End Sub
         Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing)
             Using s As New FileStream(CStr(Filename), FileMode.Create)
@@ -123,8 +125,11 @@ Namespace Microsoft.Office.Interop.Excel
         Public ReadOnly Property PageSetup As New PageSetup
         Public ReadOnly Property Outline As New Outline
         Friend Sub New(s As ISheet, b As HSSFWorkbook)
-            Me.S = s : Me.B = b
-            Cells = New Range(Me, 1, 1, 65536, 256) : Rows = Cells : Columns = Cells
+            Me.S = s
+            Me.B = b
+            Cells = New Range(Me, 1, 1, 65536, 256)
+            Rows = Cells
+            Columns = Cells
         End Sub
         Public ReadOnly Property Range(Cell1 As Object, Optional Cell2 As Object = Nothing) As Range
             Get
@@ -164,7 +169,11 @@ Namespace Microsoft.Office.Interop.Excel
         Public Property HorizontalAlignment As Object
         Public Property VerticalAlignment As Object
         Friend Sub New(w As Worksheet, r1 As Integer, c1 As Integer, r2 As Integer, c2 As Integer)
-            Me.W = w : Me.r1 = r1 : Me.c1 = c1 : Me.r2 = r2 : Me.c2 = c2
+            Me.W = w
+            Me.r1 = r1
+            Me.c1 = c1
+            Me.r2 = r2
+            Me.c2 = c2
         End Sub
 
         ' (row, column) relative to the range, or an A1-style address such as "G5:L29", "56:285" or "C:E".
@@ -186,10 +195,14 @@ Namespace Microsoft.Office.Interop.Excel
         ' Nothing for a blank cell, else String, Double, Boolean or, for a date-formatted number, Date.
         Friend Shared Function V(c As ICell, t As CellType) As Object
             Select Case t
-                Case CellType.String : Return c.StringCellValue
-                Case CellType.Boolean : Return c.BooleanCellValue
-                Case CellType.Formula : Return V(c, c.CachedFormulaResultType)
-                Case CellType.Numeric : If DateUtil.IsCellDateFormatted(c) Then Return c.DateCellValue Else Return c.NumericCellValue
+                Case CellType.String
+                    Return c.StringCellValue
+                Case CellType.Boolean
+                    Return c.BooleanCellValue
+                Case CellType.Formula
+                    Return V(c, c.CachedFormulaResultType)
+                Case CellType.Numeric
+                    If DateUtil.IsCellDateFormatted(c) Then Return c.DateCellValue Else Return c.NumericCellValue
             End Select
             Return Nothing
         End Function
