@@ -17,7 +17,9 @@ Public Class BFrmInit
             Exit Sub
         End If
 
-        setIniDat()
+        If Not CBool(setIniDat()) Then
+            Exit Sub
+        End If
 
         Me.Close()
 
@@ -104,12 +106,14 @@ Public Class BFrmInit
             sindanINFO.genchouName = cmbGenChouName.Text
             sindanINFO.genchouNo = txtGenchouNo.Text
             sindanINFO.soudanNo1 = txtSoudanNo1.Text
+            setIniDat = True
 
 
         Catch ex As Exception
-            ' The error is only logged, not rethrown, so btnSave still closes the form after a
-            ' failed write.
+            ' The error is logged, not rethrown, and False is returned so btnSave keeps the form
+            ' open after a failed write.
             LogOut("ER", "Iniファイル更新時にエラーが発生しました。詳細：" & ex.Message, True)
+            setIniDat = False
         Finally
             If Not writeFile Is Nothing Then
                 writeFile.Close()
