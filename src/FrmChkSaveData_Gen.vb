@@ -59,6 +59,7 @@ Public Class FrmChkSaveData_Gen
         Catch ex As Exception
             ' The error is logged and shown, and the dialog stays open for another try.
             C_Trace.LogOut("ER", "ファイルOPEN時にエラーが発生しました。詳細：" & ex.Message & vbCrLf, True)
+            targetFileName = ""
             Return False
         End Try
     End Function
