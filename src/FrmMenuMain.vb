@@ -48,8 +48,8 @@ Public Class FrmMenuMain
 
         If saveSeiExcelFile() Then
             MsgBoxYN(targetFileName & "にデータを保存しました。", "INFO")
+            excelSaveFL = True
         End If
-        excelSaveFL = True
     End Sub
 
     ''' <summary>
