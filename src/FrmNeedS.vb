@@ -619,8 +619,8 @@ Public Class FrmNeedS
         ' When the table is empty, or the user answers No, the table is left unchanged.
         If tmpDt.Rows.Count = 0 Then Exit Function
         If MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q") = DialogResult.No Then Exit Function
-        ' The grid row number is used directly as the table row index.
-        tmpDt.Rows.RemoveAt(tmpRow)
+        ' The grid row number is resolved through the bound view, so a sorted grid removes the selected row.
+        tmpDt.Rows.Remove(tmpDt.DefaultView(tmpRow).Row)
         tmpdg.SetDataBinding(tmpDt.DefaultView, "")
     End Function
 
