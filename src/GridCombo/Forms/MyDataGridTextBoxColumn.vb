@@ -13,9 +13,9 @@ Public Class MyDataGridTextBoxColumn
 
         ' Cells whose value reads as the text "0" are drawn white on black; others keep the grid's
         ' brushes.
-        If Not (obj Is Nothing) AndAlso CStr(obj) = "0" Then
-            foreBrush = New SolidBrush(System.Drawing.Color.White)
-            backBrush = New SolidBrush(System.Drawing.Color.Black)
+        If Not (obj Is Nothing) AndAlso Not IsDBNull(obj) AndAlso CStr(obj) = "0" Then
+            foreBrush = System.Drawing.Brushes.White
+            backBrush = System.Drawing.Brushes.Black
         End If
 
         MyBase.Paint(g, bounds, source, rowNum, backBrush, foreBrush, alignToRight)
