@@ -180,7 +180,7 @@ Module M_Common
         Catch ex As Exception
 
             C_Trace.LogOut("ER", "Excelファイルプロセス終了時にエラーが発生しました。詳細：" & ex.Message & vbCrLf, False)
-            FinishProcesses = False
+            Return False
 
         End Try
 
@@ -1243,7 +1243,7 @@ Module M_Common
     Public Function ColumnGroup(ByVal sheet As Excel.Worksheet, ByVal st As Int32, ByVal en As Int32, _
                                 ByVal closeFlag As Int32)
         Dim rangeObj As Excel.Range
-        rangeObj = sheet.Columns.Item(R1ToA1(0, st, 0, en))
+        rangeObj = sheet.Columns.Item(R1ToA1(0, st, 0, en, 1))
         rangeObj.Group()
         MRComObject(rangeObj)
         ' closeFlag is passed as the column outline level to show; 0 is given for the row levels.
