@@ -318,7 +318,7 @@ Partial Module M_Seimitsu
 
             ' 副構造物  梁幅入力 X,Y
             ' 副構造物 上段
-            If tINFOS.FlCnt = 0 Then Exit Function '-- 副構造物の有無
+            If tINFOS.FlCnt = 0 Then Return True '-- 副構造物の有無
 
             dt = Nothing
             dt = SWdt_X2
