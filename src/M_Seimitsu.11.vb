@@ -348,7 +348,7 @@ NextX2:
 
             ' When FlCnt is 0 the function leaves here, so second-floor walls and the second pair
             ' of marks are skipped, while the X2 axes and X2 panels drawn above stay on the sheet.
-            If tINFOS.FlCnt = 0 Then Exit Function
+            If tINFOS.FlCnt = 0 Then Return True
 
 
             Table = Nothing
