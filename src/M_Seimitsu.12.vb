@@ -118,6 +118,7 @@ Partial Module M_Seimitsu
                 objW.PrintOut()
             End If
             app.DisplayAlerts = True
+            preViewDrawData = True
 
         Catch ex As Exception
             C_Trace.LogOut("ER", targetFileName + " 出力時にエラーが発生しました。詳細：" & ex.Message & vbCrLf & "ファイルを開いている場合は閉じてからやり直してください。", True)
@@ -130,7 +131,7 @@ Partial Module M_Seimitsu
             End If
             Cursor.Current = Cursors.Default
         End Try
-        Return True
+        Return preViewDrawData
     End Function
 
 End Module
