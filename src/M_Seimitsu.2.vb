@@ -438,6 +438,7 @@ Partial Module M_Seimitsu
             End If
             ' Alerts are restored only after a successful output.
             exApp.DisplayAlerts = True
+            printSeiExcelFile = True
         Catch ex As Exception
             ' Any failure in filling, deleting or printing ends up here. The message tells the
             ' user to close the file and retry.
@@ -454,7 +455,7 @@ Partial Module M_Seimitsu
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
 
-        Return (True)
+        Return printSeiExcelFile
 
     End Function
 
