@@ -90,6 +90,7 @@ Partial Module M_Seimitsu
                 Else
                     tINFOS.Bairitu = getDatatoCell(xlSheet, 33, 2)  ' 倍率
                 End If
+                getInfoSei_Data = True
                 Exit Function
 
             Else
