@@ -58,11 +58,10 @@ Partial Module M_Seimitsu
                         l = 0
                         '最初の列のインデックス
                         ElmXBaseCnt = ColIdx
-                        ' Each data row has 46 items (0 to 45). The ElseIf below tests the sheet
-                        ' column k, not the item index, so it only matches while ColIdx is 14. In
-                        ' the first block, items 0-11 go to columns 14-25 and items 12-16 go to
-                        ' hidden columns 126-130. Items 17-38 go to columns 26-47, and items 39-45
-                        ' go to hidden columns 131-137.
+                        ' Each data row has 46 items (0 to 45). In either block, items 0-11 go to
+                        ' the block's first 12 columns (14-25 or 62-73) and items 12-16 go to hidden
+                        ' columns 126-130. Items 17-38 go to the next 22 columns (26-47 or 74-95),
+                        ' and items 39-45 go to hidden columns 131-137, where setKabeDetail reads them.
                         For k = ColIdx To ColIdx + 45
                             ' Items 39 and above always go to the hidden area, whichever block is
                             ' active.
@@ -72,7 +71,7 @@ Partial Module M_Seimitsu
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_X1.Rows(i - ElmCntY)(k - ColIdx), False)
                                 End If
                                 l = l + 1
-                            ElseIf (k >= 26 And k <= 30) Then
+                            ElseIf ((k - ColIdx) >= 12 And (k - ColIdx) <= 16) Then
                                 '非表示項目
                                 If IsDBNull(SWdt_X1.Rows(i - ElmCntY)(k - ColIdx)) = False Then
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_X1.Rows(i - ElmCntY)(k - ColIdx), False)
@@ -93,8 +92,8 @@ Partial Module M_Seimitsu
                         ' lands back on row 5, in columns from 62.
                         If (i = (ElmCntY + 69)) Then
                             ColIdx = 62       '2段目
-                            ' In the second block no item falls into the 26-30 test. Items 0-38 go
-                            ' to columns 62-100, and items 39-45 go to hidden columns 135-141.
+                            ' The next row resets l to 0: the hidden columns 126-137 are shared with
+                            ' the first block's row, as setKabeDetail reads them for both blocks.
                             l = 9 'LからP定義されているため
                             ElmYBaseCnt = ElmCntY
                         End If
@@ -128,7 +127,7 @@ Partial Module M_Seimitsu
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_Y1.Rows(i - ElmCntY)(k - ColIdx), False)
                                 End If
                                 l = l + 1
-                            ElseIf (k >= 26 And k <= 30) Then
+                            ElseIf ((k - ColIdx) >= 12 And (k - ColIdx) <= 16) Then
                                 '非表示項目
                                 If IsDBNull(SWdt_Y1.Rows(i - ElmCntY)(k - ColIdx)) = False Then
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_Y1.Rows(i - ElmCntY)(k - ColIdx), False)
@@ -175,7 +174,7 @@ Partial Module M_Seimitsu
                         ' With no second storey, the second-storey sections and the SWdt_N2 area
                         ' are neither cleared nor written, so they keep what the sheet already
                         ' held.
-                        Exit Function
+                        Return True
                     End If
 
                     '2階出力
@@ -207,7 +206,7 @@ Partial Module M_Seimitsu
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_X2.Rows(i - ElmCntY)(k - ColIdx), False)
                                 End If
                                 l = l + 1
-                            ElseIf (k >= 26 And k <= 30) Then
+                            ElseIf ((k - ColIdx) >= 12 And (k - ColIdx) <= 16) Then
                                 '非表示項目
                                 If IsDBNull(SWdt_X2.Rows(i - ElmCntY)(k - ColIdx)) = False Then
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_X2.Rows(i - ElmCntY)(k - ColIdx), False)
@@ -257,7 +256,7 @@ Partial Module M_Seimitsu
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_Y2.Rows(i - ElmCntY)(k - ColIdx), False)
                                 End If
                                 l = l + 1
-                            ElseIf (k >= 26 And k <= 30) Then
+                            ElseIf ((k - ColIdx) >= 12 And (k - ColIdx) <= 16) Then
                                 '非表示項目
                                 If IsDBNull(SWdt_Y2.Rows(i - ElmCntY)(k - ColIdx)) = False Then
                                     setDatatoCell(xlSheet, ElmYBaseCnt, 126 + l, SWdt_Y2.Rows(i - ElmCntY)(k - ColIdx), False)
@@ -368,7 +367,7 @@ Partial Module M_Seimitsu
                     If tINFOS.FlCnt = 0 Then
                         ' With no second storey, rows 151 and 224 onward in columns 53-60 keep
                         ' their previous contents.
-                        Exit Function
+                        Return True
                     End If
 
                     '2階分
