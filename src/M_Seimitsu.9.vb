@@ -188,6 +188,7 @@ Partial Module M_Seimitsu
             C_Trace.LogOut("ER", "壁リスト情報出力時にエラーが発生しました。詳細：" & ex.Message, True)
             Return False
         End Try
+        Return True
     End Function
 
 
