@@ -103,8 +103,16 @@ Partial Module M_Seimitsu
 
                 MRComObject(excelSheet)
 
+            Else
+                MsgBoxErr("指定されたExcelファイルは、木造住宅耐震診断・精密診断用のExcelファイルではありません。" & vbCrLf & _
+                    "ファイルを確認し、再度指定して下さい。")
+                MRComObject(excelSheet)
+                readSeiExcelFile = False
+                Exit Function
             End If
             '-------------------------------------------------------------------
+
+            readSeiExcelFile = True
 
         Catch myErr1
             ' Item("DataSheet") throws when the sheet is absent, leaving excelSheet Nothing, so a
@@ -115,6 +123,7 @@ Partial Module M_Seimitsu
                 readSeiExcelFile = False
                 Exit Function
             End If
+            MRComObject(excelSheet)
             C_Trace.LogOut("ER", targetFileName & " 出力時にエラーが発生しました。詳細：" & myErr1.Message & vbCrLf & _
                    "ファイルを開いている場合は閉じてからやり直してください。", True)
             readSeiExcelFile = False
@@ -128,8 +137,6 @@ Partial Module M_Seimitsu
             End If
             Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
-
-        readSeiExcelFile = True
 
     End Function
 
@@ -180,6 +187,7 @@ Partial Module M_Seimitsu
             saveKakubu_Data(excelSheet)
 
             MRComObject(excelSheet)
+            excelSheet = Nothing
 
             '保存時に警告メッセージを表示する設定を解除
             excelApp.DisplayAlerts = False
@@ -190,7 +198,10 @@ Partial Module M_Seimitsu
             '保存時に警告メッセージを表示する設定を戻す
             excelApp.DisplayAlerts = True
 
+            saveSeiExcelFile = True
+
         Catch myErr1
+            If Not excelSheet Is Nothing Then MRComObject(excelSheet)
             C_Trace.LogOut("ER", targetFileName & " 出力時にエラーが発生しました。詳細：" & myErr1.Message & vbCrLf & _
                    "ファイルを開いている場合は閉じてからやり直してください。", True)
             saveSeiExcelFile = False
@@ -202,7 +213,6 @@ Partial Module M_Seimitsu
             Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
 
-        saveSeiExcelFile = True
         ' This is reached only when no exception was raised, because the Catch block exits before
         ' it.
         excelSaveFL = True
