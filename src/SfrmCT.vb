@@ -459,6 +459,8 @@ Public Class SfrmCT
 
         Dim tmpDt As DataTable
         Dim tmpdg As DataGrid
+        Dim tmpPci As TextBox
+        Dim tmpSci As TextBox
         Dim tmpRw As Integer
 
         '各種データテーブルを渡す
@@ -468,25 +470,35 @@ Public Class SfrmCT
                 tmpDt = SCdt_X1
                 tmpRw = gdX1.CurrentCell.RowNumber
                 tmpdg = gdX1
+                tmpPci = txtPciX1
+                tmpSci = txtSciX1
                 '１F（Y方向）
             Case 1
                 tmpDt = SCdt_Y1
                 tmpRw = gdY1.CurrentCell.RowNumber
                 tmpdg = gdY1
+                tmpPci = txtPciY1
+                tmpSci = txtSciY1
                 '２F（X方向）
             Case 2
                 tmpDt = SCdt_X2
                 tmpRw = gdX2.CurrentCell.RowNumber
                 tmpdg = gdX2
+                tmpPci = txtPciX2
+                tmpSci = txtSciX2
                 '２F（Y方向）
             Case 3
                 tmpDt = SCdt_Y2
                 tmpRw = gdY2.CurrentCell.RowNumber
                 tmpdg = gdY2
+                tmpPci = txtPciY2
+                tmpSci = txtSciY2
         End Select
 
         ' The grid is passed so it can be bound again after the delete.
         Call DelData(tmpDt, tmpRw, tmpdg)
+        tmpPci.Text = getPwSum(tmpDt, 11)
+        tmpSci.Text = getSwSum(tmpDt, 12)
 
     End Sub
 #End Region
