@@ -11,6 +11,8 @@ Public Class SfrmDraw
         Dim p As New Pen(Color.Black, 3)
         ' Drawn through CreateGraphics, so the line is lost the next time PictureBox1 repaints.
         gr.DrawLine(p, 0, 0, 100, 100)
+        p.Dispose()
+        gr.Dispose()
 
     End Function
 
