@@ -258,13 +258,12 @@ Partial Public Class SfrmInfo
 
     Private Sub cmbFlCnt_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbFlCnt.SelectedIndexChanged
         ' One storey: the second-floor shape, height and judgement inputs are cleared or
-        ' disabled. FlJudge is reset so a save cannot carry an earlier two-storey judgement.
+        ' disabled. FlJudge is left alone here: the save stores it as 0 while the box is hidden.
         If cmbFlCnt.SelectedIndex = 0 Then
             cmbKeijou2.SelectedIndex = -1
             cmbKeijou2.Enabled = False
             txtKaiH2.Enabled = False
             ChkFljudge.Visible = False
-            tINFOS.FlJudge = False
         Else
             cmbKeijou2.Enabled = True
             txtKaiH2.Enabled = True
