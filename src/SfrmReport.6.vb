@@ -208,7 +208,7 @@ Partial Public Class SfrmReport
     End Function
 
     Private Function setReportResultData()
-        ' FlCnt is saved before it may be zeroed, and restored at the end of a successful run.
+        ' FlCnt is saved before it may be zeroed, and restored before the function returns.
         Dim tmpFlCnt As Integer = tINFOS.FlCnt
         ' The required strength is worked out with the true FlCnt, before it is zeroed.
         ' NeedTHouhou values other than 1 or 2 compute nothing here.
@@ -228,12 +228,14 @@ Partial Public Class SfrmReport
         End If
 
         If CalcGouseiRitu() = False Then
+            tINFOS.FlCnt = tmpFlCnt
             Exit Function
         End If
 
         Hds01 = New DataSet("HGD1")
         Hdt01 = Hds01.Tables.Add("HGD1")
         If setListView(Hdt01, Sdt01, 1) = False Then
+            tINFOS.FlCnt = tmpFlCnt
             Exit Function
         End If
 
@@ -243,15 +245,18 @@ Partial Public Class SfrmReport
             Hds02 = New DataSet("HGD2")
             Hdt02 = Hds02.Tables.Add("HGD2")
             If setListView(Hdt02, Sdt02, 2) = False Then
+                tINFOS.FlCnt = tmpFlCnt
                 Exit Function
             End If
         End If
 
         If CalcHensin(tmpFlCnt) = False Then
+            tINFOS.FlCnt = tmpFlCnt
             Exit Function
         End If
 
         If setTeigenFe() = False Then
+            tINFOS.FlCnt = tmpFlCnt
             Exit Function
         End If
 
