@@ -219,7 +219,9 @@ Partial Public Class SfrmReport
         ' Full-width digits are narrowed so that CInt can parse them. Setting Text raises
         ' TextChanged again only when the conversion changed the text.
         txtBairitu.Text = StrConv(txtBairitu.Text, VbStrConv.Narrow)
-        M_Seimitsu.tINFOS.Bairitu = CInt(txtBairitu.Text)
+        If IsNumeric(txtBairitu.Text) Then
+            M_Seimitsu.tINFOS.Bairitu = CInt(txtBairitu.Text)
+        End If
     End Sub
 
     Private Sub txtChouName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtChouName.KeyDown
