@@ -159,10 +159,10 @@ NextStep:
         For Each tmpDat In arrShokenList
             wRow = ShokenDt.NewRow
             wRow.Item("no") = i + 1
-            wSepDat = sep_Dat(tmpDat, ",")
+            wSepDat = Split(tmpDat, ",", 2)
 
-            ' A line with no comma becomes an entry with an empty category. Only the first two
-            ' comma-separated parts are used.
+            ' A line with no comma becomes an entry with an empty category. Everything after the
+            ' first comma is the text.
             If wSepDat.Length > 1 Then
                 wRow.Item("cat") = wSepDat(0)
                 wRow.Item("dat") = Replace(wSepDat(1), "C_R", vbCrLf)
@@ -223,7 +223,10 @@ NextStep:
 
             arrShokenList.Add(tmpDat)
 
-            arrShokenCat.Add(cmbCat.Text)
+            If chkCatList(cmbCat.Text) = False Then
+                arrShokenCat.Add(cmbCat.Text)
+                cmbCat.Items.Add(cmbCat.Text)
+            End If
             ''-----------------------------------------------------------
 
             wStrmW.WriteLine(tmpDat)
@@ -239,7 +242,8 @@ NextStep:
     End Function
 
     ''' <summary>
-    ''' mode 0 writes the edit boxes into the row under the grid cursor before saving. mode 1 only
+    ''' mode 0 writes the edit boxes into the row loaded for editing (lblNo), or else the row under
+    ''' the grid cursor, before saving. mode 1 only
     ''' saves the table as it stands, as after a delete. Both rebuild arrShokenList and renumber
     ''' "No" in table order.
     ''' </summary>
@@ -252,7 +256,11 @@ NextStep:
 
         Try
             If mode = 0 Then
-                wDatNo = dgShoken.CurrentCell.RowNumber
+                If Len(lblNo.Text) > 0 Then
+                    wDatNo = CInt(lblNo.Text)
+                Else
+                    wDatNo = dgShoken.CurrentCell.RowNumber
+                End If
                 wRow = ShokenDt.Rows(wDatNo)
 
                 wRow.Item("dat") = txtShoken_D.Text
