@@ -199,7 +199,9 @@ Partial Public Class StartParent
             Case "新 規"
                 If Len(targetFileName) > 0 And targetFileName <> "new" Then
                     If MsgBoxYN("現在表示中のデータをExcelに保存しますか？", "Q") = MsgBoxResult.Yes Then
-                        saveSeiExcelFile()
+                        If Not saveSeiExcelFile() Then
+                            Exit Sub
+                        End If
                         MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
                     End If
                 End If
@@ -212,7 +214,9 @@ Partial Public Class StartParent
             Case "開  く"
                 If targetFileName <> "new" And targetFileName <> "" Then
                     If MsgBoxYN("現在表示中のデータをExcelに保存しますか？", "Q") = MsgBoxResult.Yes Then
-                        saveSeiExcelFile()
+                        If Not saveSeiExcelFile() Then
+                            Exit Sub
+                        End If
                         MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
                     End If
                 End If
@@ -235,7 +239,9 @@ Partial Public Class StartParent
                         Exit Sub
                     End If
                 End If
-                saveSeiExcelFile()
+                If Not saveSeiExcelFile() Then
+                    Exit Sub
+                End If
                 MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
                 excelSaveFL = True
             Case "設 定"
