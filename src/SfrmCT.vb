@@ -440,9 +440,9 @@ Public Class SfrmCT
         ' Only No cancels. Any other result goes on to delete the row.
         If rtn = DialogResult.No Then Exit Function
 
-        ' RemoveAt takes the row out of the table at once instead of marking it Deleted. The index
-        ' has the same table-order rule as editing.
-        tmpDt.Rows.RemoveAt(tmpRow)        '選択されている行を削除する
+        ' Remove takes the row out of the table at once instead of marking it Deleted. The grid row
+        ' number is resolved through the bound view, so a sorted grid removes the selected row.
+        tmpDt.Rows.Remove(tmpDt.DefaultView(tmpRow).Row)        '選択されている行を削除する
         tmpdg.SetDataBinding(tmpDt.DefaultView, "")   '一覧にセットする
 
     End Function
