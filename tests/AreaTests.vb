@@ -27,7 +27,9 @@ Public Class AreaTests
                                    Const SQ = "txt_lx,txt_ly,txt_a,txt_b,chkBal"
                                    Input(SQ, {"0", "0", "", "", "0"}, {"0", "0", "3.64", "5.46", "0"}, {"0", "5.46", "1.82", "0.91", "1"}, {"3.64", "4", "2", "1", "0"})
                                    UI.Click(n.linkSq)
-                                   n.gd1.CurrentRowIndex = 2
+                                   ' sorted by a (descending), the grid shows the third row second
+                                   Sdt01.DefaultView.Sort = "a DESC"
+                                   n.gd1.CurrentRowIndex = 1
                                    UI.Click(n.gd1)
                                    UI.Answer(DialogResult.Yes)
                                    n.btnDelete.PerformClick()

@@ -60,6 +60,7 @@ Public Class ColumnTests
                    ct.btnDel.PerformClick()
                    Assert.Equal(1, SCdt_X1.Rows.Count)
                    Assert.Equal("H501", SCdt_X1.Rows(0)("Code"))
+                   Assert.Equal(1.6D, CDec(ct.txtPciX1.Text))
                    ct.Close()
                    ' toolbar 新規 then the column screen again
                    releaseGlobals()

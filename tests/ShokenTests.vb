@@ -28,4 +28,36 @@ Public Class ShokenTests
                    End Try
                End Sub)
     End Sub
+    <Fact>
+    Public Sub EditKeepsCommasNewCategoryAndLoadedRow()
+        UI.Run(Sub()
+                   Dim ini = Application.StartupPath & "/SHOKEN.ini"
+                   File.WriteAllLines(ini, {"基礎,補修する,または補強する", "屋根,軽量化する"}, Text.Encoding.Default)
+                   Dim rep As New SfrmReport
+                   Dim cats As Object() = Nothing
+                   UI.OnDialog(Sub(f)
+                                   Dim s = DirectCast(f, SfrmShoken)
+                                   s.cmbCat.Text = "壁"
+                                   s.txtShoken_D.Text = "壁を増設する"
+                                   s.btnSave.PerformClick()
+                                   cats = s.cmbCat.Items.Cast(Of Object).ToArray()
+                                   ' 修正 loads the second row; saving after a click on the first still updates the second
+                                   s.dgShoken.CurrentRowIndex = 1
+                                   s.cmdOffRead.PerformClick()
+                                   s.dgShoken.CurrentRowIndex = 0
+                                   UI.Click(s.dgShoken)
+                                   s.txtShoken_D.Text = "金属板葺とする"
+                                   s.btnSave.PerformClick()
+                                   s.btnEnd.PerformClick()
+                               End Sub)
+                   Try
+                       UI.Click(rep.linkShoken)
+                       Assert.Contains("壁", cats)
+                       Assert.Equal({"基礎,補修する,または補強する", "屋根,金属板葺とする", "壁,壁を増設する"}, File.ReadAllLines(ini, Text.Encoding.Default))
+                   Finally
+                       rep.Dispose()
+                       File.Delete(ini)
+                   End Try
+               End Sub)
+    End Sub
 End Class
