@@ -1,4 +1,0 @@
-Partial Class SfrmInfo
-    Inherits System.Windows.Forms.Form
-
-End Class

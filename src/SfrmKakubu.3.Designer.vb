@@ -1,4 +1,0 @@
-Partial Class SfrmKakubu
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class SfrmReport
-    Inherits System.Windows.Forms.Form
-
-End Class
